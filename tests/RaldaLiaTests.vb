@@ -16,13 +16,15 @@ Public Class RaldaLiaTests
     Public Sub StartShowsSplashThenMainFormAndSavesTheWindowOnShutdown()
         StopSplash = False
         Dim app = Global.RaldaLia.My.MyProject.Application
-        Dim splashShown As Boolean, closedSize As Size
+        Dim splashShown, splashGone As Boolean, closedSize As Size
+        Dim clock = Stopwatch.StartNew()
         Dim ticker As New Timer With {.Interval = 50}
         AddHandler ticker.Tick, Sub()
                                     If TypeOf app.SplashScreen Is SplashScreen1 AndAlso app.SplashScreen.Visible Then splashShown = True
                                     Dim main = app.ApplicationContext.MainForm
-                                    If TypeOf main Is Form1 AndAlso main.Visible AndAlso app.SplashScreen Is Nothing Then
+                                    If TypeOf main Is Form1 AndAlso main.Visible AndAlso (app.SplashScreen Is Nothing OrElse clock.ElapsedMilliseconds > 10000) Then
                                         ticker.Stop()
+                                        splashGone = app.SplashScreen Is Nothing
                                         main.Size = New Size(432, 321)
                                         closedSize = main.Size
                                         main.Close()
@@ -32,6 +34,7 @@ Public Class RaldaLiaTests
         app.Run(New String() {})
 
         Assert.True(splashShown)
+        Assert.True(splashGone)
         Assert.True(StopSplash)
         Global.RaldaLia.My.Settings.Reload()
         Assert.Equal(closedSize, Global.RaldaLia.My.Settings.Groesse)
