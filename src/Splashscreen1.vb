@@ -21,7 +21,7 @@ Public NotInheritable Class SplashScreen1
         Timer1.Enabled = False
         Timer1.Interval = 100
 
-        ProgressBar1.Maximum = 50
+        ProgressBar1.Maximum = 100
         ProgressBar1.Minimum = 0
         ProgressBar1.MarqueeAnimationSpeed = 40
         ProgressBar1.Style = ProgressBarStyle.Marquee
@@ -46,9 +46,9 @@ Public NotInheritable Class SplashScreen1
             Ticker = Ticker + 1
             If Ticker > 100 Then Ticker = 0
 
-            If Me.Opacity < 100 Then
-                Me.Opacity = Ticker
-                If (Me.Opacity Mod 10) = 0 Then Application.DoEvents()
+            If Me.Opacity < 1 Then
+                Me.Opacity = Ticker / 100
+                If (Ticker Mod 10) = 0 Then Application.DoEvents()
             End If
 
             Me.BringToFront()

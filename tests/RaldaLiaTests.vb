@@ -46,6 +46,7 @@ Public Class RaldaLiaTests
         Using splash As New SplashScreen1()
             splash.Show()
             Wait(Function() splash.Opacity > 0)
+            Assert.True(splash.Opacity < 1)
             Assert.True(splash.TopMost)
 
             StopSplash = True
