@@ -1,12 +1,12 @@
 Module Installer
-    Public ReadOnly Property a()
+    Public ReadOnly Property InstallerObject()
         Get
             On Error Resume Next
             Err.Clear()
             ' Each read creates a new COM object, or returns Nothing if creation fails.
-            a = CreateObject("WindowsInstaller.Installer")
+            InstallerObject = CreateObject("WindowsInstaller.Installer")
             If Err.Number <> 0 Then
-                a = Nothing
+                InstallerObject = Nothing
                 Err.Clear()
             End If
         End Get

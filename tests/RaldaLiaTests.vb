@@ -86,8 +86,8 @@ Public Class RaldaLiaTests
 
     <Fact>
     Public Sub EachReadOfInstallerGivesANewObject()
-        Dim first = Installer.a
-        Dim second = Installer.a
+        Dim first = Installer.InstallerObject
+        Dim second = Installer.InstallerObject
         Assert.IsType(Of WindowsInstaller)(first)
         Assert.NotSame(first, second)
     End Sub
