@@ -5,11 +5,9 @@ Public NotInheritable Class SplashScreen1
     Private Sub SplashScreen1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         On Error Resume Next
         Dim Lp As Integer = 0
-        Dim TempValue As Integer
 
         Timer1.Enabled = False
-        TempValue = CInt(Me.Opacity)
-        For Lp = TempValue To 0 Step -1
+        For Lp = CInt(Me.Opacity) To 0 Step -1
             Me.Opacity = 0
         Next
 
